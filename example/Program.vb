@@ -1,5 +1,5 @@
 'The host's part: a window that embeds one PdfCGuiPanel screen and lets it follow the window's size.
-Module Program
+Public Module Program
     Sub Main()
         Dim host As New Form()
         host.Text = "PdfCGuiPanel example"
