@@ -2,7 +2,7 @@ Public Class PdfCGuiPanel
 
     '*** Declarations for properties and variables ***
     '*** to update them.                            ***
-    Friend mXOffset As Integer 'horizontal offset in twips
+    Friend mXOffset As Integer 'horizontal offset in pixels
     Public Property xOffset() As Integer
         Get
             Return mXOffset
@@ -12,7 +12,7 @@ Public Class PdfCGuiPanel
         End Set
     End Property
 
-    Friend mMinWidth As Integer 'mininum form width
+    Friend mMinWidth As Integer 'minimum form width
     Public Property minWidth() As Integer
         Get
             Return mMinWidth
